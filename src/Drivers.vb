@@ -1,0 +1,13 @@
+Public Class Drivers
+
+    Dim userName As String
+    Dim password As String
+    ''' <summary>
+    ''' Each click overwrites both stored values, empty text included.
+    ''' </summary>
+    Private Sub loginBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loginBTN.Click
+        userName = userNameTB.Text
+        password = passwordTB.Text
+        displayLBL.Text = password
+    End Sub
+End Class

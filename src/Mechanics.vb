@@ -1,0 +1,14 @@
+Public Class Mechanics
+
+    Dim userName As String
+    Dim password As String
+    ''' <summary>
+    ''' Each click overwrites both fields and shows the typed password in displayLBL.
+    ''' </summary>
+    Private Sub loginBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles loginBTN.Click
+        userName = userNameTB.Text
+        password = passwordTB.Text
+        displayLBL.Text = password
+
+    End Sub
+End Class
