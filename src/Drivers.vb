@@ -10,4 +10,8 @@ Public Class Drivers
         password = passwordTB.Text
         displayLBL.Text = password
     End Sub
+
+    Private Sub cancelBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelBTN.Click
+        Me.Close()
+    End Sub
 End Class

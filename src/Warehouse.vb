@@ -12,4 +12,8 @@ Public Class Warehouse
         displayLBL.Text = password
 
     End Sub
+
+    Private Sub cancelBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cancelBTN.Click
+        Me.Close()
+    End Sub
 End Class

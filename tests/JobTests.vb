@@ -61,6 +61,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub CancelClosesEachDialogAndLeavesTheMainWindow()
+        Dim shownAfterCancel As New List(Of Boolean)
+        Dim seen = OpenEachRole(Sub(dialog)
+                                    CType(dialog.Controls("cancelBTN"), Button).PerformClick()
+                                    shownAfterCancel.Add(dialog.Visible)
+                                    ' A Cancel that does nothing fails the test instead of leaving it waiting.
+                                    If dialog.Visible Then dialog.Close()
+                                End Sub)
+        Assert.Equal({False, False, False}, shownAfterCancel)
+        Assert.Equal({True, True, True}, seen.Select(Function(s) s.Item2))
+    End Sub
+
+    <Fact>
     Public Sub LoginShowsTheTypedPasswordOnEachRole()
         For Each dialog As Form In {New Drivers, New Mechanics, New Warehouse}
             Try
