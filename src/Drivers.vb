@@ -8,7 +8,7 @@ Public Class Drivers
     Private Sub loginBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loginBTN.Click
         userName = userNameTB.Text
         password = passwordTB.Text
-        displayLBL.Text = password
+        displayLBL.Text = New String(passwordTB.PasswordChar, password.Length)
     End Sub
 
     Private Sub cancelBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelBTN.Click

@@ -3,12 +3,12 @@ Public Class Mechanics
     Dim userName As String
     Dim password As String
     ''' <summary>
-    ''' Each click overwrites both fields and shows the typed password in displayLBL.
+    ''' Each click overwrites both fields and shows the typed password in displayLBL, masked as in passwordTB.
     ''' </summary>
     Private Sub loginBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles loginBTN.Click
         userName = userNameTB.Text
         password = passwordTB.Text
-        displayLBL.Text = password
+        displayLBL.Text = New String(passwordTB.PasswordChar, password.Length)
 
     End Sub
 

@@ -13,22 +13,25 @@ Public Class TypeLogin
 #End Region
 
     ''' <summary>
-    ''' Each click builds a new login window and blocks here until it closes.
+    ''' Each click builds a new login window and blocks here until it closes, then disposes it.
     ''' </summary>
     Private Sub LoginDrivers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginDrivers.Click
         Dim theDrivers As New Drivers
         theDrivers.ShowDialog()
+        theDrivers.Dispose()
     End Sub
 
     Private Sub LoginMechanics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginMechanics.Click
         Dim theMechanics As New Mechanics
         theMechanics.ShowDialog()
+        theMechanics.Dispose()
 
     End Sub
 
     Private Sub LoginWarehouse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginWarehouse.Click
         Dim theWarehouse As New Warehouse
         theWarehouse.ShowDialog()
+        theWarehouse.Dispose()
 
     End Sub
 

@@ -74,7 +74,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub LoginShowsTheTypedPasswordOnEachRole()
+    Public Sub LoginShowsTheTypedPasswordMaskedOnEachRole()
         For Each dialog As Form In {New Drivers, New Mechanics, New Warehouse}
             Try
                 dialog.Show()
@@ -82,7 +82,7 @@ Public Class JobTests
                 dialog.Controls("userNameTB").Text = "ann"
                 dialog.Controls("passwordTB").Text = "s3cret"
                 login.PerformClick()
-                Assert.Equal("s3cret", dialog.Controls("displayLBL").Text)
+                Assert.Equal("******", dialog.Controls("displayLBL").Text)
                 dialog.Controls("passwordTB").Text = ""
                 login.PerformClick()
                 Assert.Equal("", dialog.Controls("displayLBL").Text)
