@@ -3,7 +3,7 @@ Namespace JITDataSetUtil
     Public Class DesignerUtil
         Public Shared Function IsDesignTime() As Boolean
             Dim coreAssembly As [Assembly] = GetType(Integer).Assembly
-            If (Not (coreAssembly) Is Nothing) Then
+            If coreAssembly IsNot Nothing Then
                 ' Matches only the trailing public key token of the assembly defining Integer.
                 If (coreAssembly.FullName.ToUpper.EndsWith("B77A5C561934E089")) Then
                     Return True
@@ -17,7 +17,7 @@ Namespace JITDataSetUtil
         ''' </summary>
         Public Shared Function IsRunTime() As Boolean
             Dim coreAssembly As [Assembly] = GetType(Integer).Assembly
-            If (Not (coreAssembly) Is Nothing) Then
+            If coreAssembly IsNot Nothing Then
                 If (coreAssembly.FullName.ToUpper.EndsWith("969DB8053D3322AC")) Then
                     Return True
                 End If
